@@ -7,7 +7,7 @@ Public Class Form1
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' No handler ever sets Enabled back to True, so the panel never responds to user input,
         ' even while it is visible.
-        WebBrowser1.Enabled = False
+        CType(WebBrowser1, Control).Enabled = False
         WebBrowser1.Visible = False
     End Sub
 
@@ -32,7 +32,7 @@ Public Class Form1
         ' still loading.
         WebBrowser1.Navigate(New Uri("https://www.youtube.com/watch?v=kwxtkBcayK8"))
         WebBrowser1.Visible = True
-        WebBrowser1.Enabled = False
+        CType(WebBrowser1, Control).Enabled = False
 
     End Sub
 
